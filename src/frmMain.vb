@@ -188,7 +188,7 @@ Public Class frmMain
         txtSysID.Text = getMySysID()
 
         Dim myLCID As String = My.Computer.Info.InstalledUICulture.ThreeLetterISOLanguageName
-        Dim dutch As String = "nlt"
+        Dim dutch As String = "nld"
 
         If myLCID = "eng" Then
             setUIToEnglish()
