@@ -26,9 +26,9 @@ Module GozerStub
                     "<soap:Envelope xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/""><soap:Body>" &
                     "<" & operation & "Response xmlns=""" & ServiceNamespace & """ />" &
                     "</soap:Body></soap:Envelope>")
+                Console.WriteLine(operation)
                 context.Response.ContentType = "text/xml; charset=utf-8"
                 context.Response.OutputStream.Write(reply, 0, reply.Length)
-                Console.WriteLine(operation)
             Else
                 context.Response.StatusCode = 400
             End If
