@@ -119,7 +119,7 @@ Public Class GozerStandIn
     Implements IDisposable
 
     Private Shared standIn As Process
-    Friend Shared ReadOnly Operations As New List(Of String)
+    Private Shared ReadOnly Operations As New List(Of String)
 
     ''' <summary>
     ''' Starts the stand-in unless it runs, and forgets the operations answered so far.
