@@ -78,7 +78,7 @@ Public Class frmMain
             Exit Sub
         Else
             mySerial = txtSerialNumber.Text
-            mySerial.Trim()
+            mySerial = mySerial.Trim()
             leftSerial = Strings.Left(mySerial, 1)
 
             Try

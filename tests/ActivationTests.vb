@@ -20,11 +20,13 @@ Public Class ActivationTests
     End Sub
 
     ''' <summary>
-    ''' A serial that starts with a letter loses its first four characters before the check.
+    ''' A serial that starts with a letter loses its first four characters before the check;
+    ''' spaces around a typed or pasted serial are trimmed first.
     ''' </summary>
     <Theory>
     <InlineData("12345678")>
     <InlineData("ABCD12345678")>
+    <InlineData(" 12345678 ")>
     Public Sub ASerialAlreadyActivatedHereIsRefused(ByVal serial As String)
         GozerStandIn.Start()
         MakeWindFile()
