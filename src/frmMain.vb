@@ -61,7 +61,6 @@ Public Class frmMain
         Dim validSerial As Boolean
         Dim mySerial As String
         Dim leftSerial As String
-        Dim myMID As Integer
         Dim errInfo As String = ""
         Dim mySecurityStatus As String = ""
         Dim myDVRSerial As String = ""
@@ -269,7 +268,7 @@ Public Class frmMain
 
     End Function
     Private Function getMyDVRSerial() As String
-        Dim myWorkingSerial, defaultSerial As String
+        Dim defaultSerial As String
         defaultSerial = "8938BEA5D7A153"
 
         If My.Application.CommandLineArgs.Count > 1 Then
@@ -374,7 +373,7 @@ Public Class frmMain
                         pgGozer.Value = 0
                         msgPanel(cDVRSerError, msgTypes.failure)
                     Else
-                        Dim bWriteSuccess As Boolean = myGozer.writeDVRSerial(myDVRSerial, mySerial)
+                        myGozer.writeDVRSerial(myDVRSerial, mySerial)
                         Me.Show()
                         timerProg.Start()
                     End If
@@ -457,9 +456,6 @@ Public Class frmMain
             msgPanel(cUnableToConnect, msgTypes.failure)
             Exit Sub
         End Try
-
-        Dim mComX As Integer = Me.Location.X
-        Dim mComY As Integer = Me.Location.Y
 
         If regMasterRecord = False Then
             If dvrSerialNeeded Then
@@ -561,9 +557,6 @@ Public Class frmMain
             Exit Sub
         End Try
 
-        Dim mComX As Integer = Me.Location.X
-        Dim mComY As Integer = Me.Location.Y
-
         If regMasterRecord = False Then
             If dvrSerialNeeded Then
                 timerProg.Stop()
@@ -659,9 +652,6 @@ Public Class frmMain
             Exit Sub
         End Try
 
-        Dim mComX As Integer = Me.Location.X
-        Dim mComY As Integer = Me.Location.Y
-
         If regMasterRecord = False Then
             If dvrSerialNeeded Then
                 timerProg.Stop()
@@ -755,9 +745,6 @@ Public Class frmMain
             msgPanel(cUnableToConnect, msgTypes.failure)
             Exit Sub
         End Try
-
-        Dim mComX As Integer = Me.Location.X
-        Dim mComY As Integer = Me.Location.Y
 
         If regMasterRecord = False Then
             If dvrSerialNeeded Then
@@ -853,9 +840,6 @@ Public Class frmMain
             msgPanel(cUnableToConnect, msgTypes.failure)
             Exit Sub
         End Try
-
-        Dim mComX As Integer = Me.Location.X
-        Dim mComY As Integer = Me.Location.Y
 
         If regMasterRecord = False Then
             If dvrSerialNeeded Then
@@ -1295,7 +1279,6 @@ Public Class frmMain
 
     End Sub
     Public Sub registerMsgPanel(ByVal strMsg As String)
-        Dim myProducts As String()
         pnlApp.Visible = False
         pnlMsg.Visible = True
         lblMsgText.Text = "The following products have been registered on this machine: " & vbCrLf & vbCrLf
@@ -1334,7 +1317,6 @@ Public Class frmMain
 
         Dim connstring As String = "Data Source=sqlhost.example;Initial Catalog=""FENBEREX DATA"";Persist Security Info=True; User ID=FAQ;Password=YOUR_DB_PASSWORD"
         Dim mydatatable As New DataTable()
-        Dim result As Integer
 
         Dim command As String = "SELECT * FROM tblOEM_ProductPurchase Where (SerialNumber = @serial)"
         Dim da As New SqlDataAdapter(command, connstring)
@@ -1467,7 +1449,6 @@ Public Class frmMain
             Dim numpassregs(numrows) As String
             Dim allSysIDs(numrows) As String
 
-            Dim loops = numrows - 1
             If numrows = 0 Then
                 Return 1
             Else
@@ -1576,7 +1557,6 @@ Public Class frmMain
                 Dim numpassregs(numrows) As String
                 Dim allSysIDs(numrows) As String
 
-                Dim loops = numrows - 1
                 If numrows = 0 Then
                     Return 1
                 Else
