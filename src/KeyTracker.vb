@@ -34,7 +34,7 @@ Module KeyTracker
                 End If
                 Sources = key.GetValue("SourceNum")
                 ' Each new hash is appended after the existing entries.
-                ToAdd = Sources.ToString + strtoadd
+                ToAdd = Sources + strtoadd
                 key.DeleteValue("SourceNum")
                 key.SetValue(ValName, ToAdd)
             End If

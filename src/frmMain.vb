@@ -144,7 +144,7 @@ Public Class frmMain
                         Dim intTypeS As Integer = 0
 
                         Try
-                            If myGozer.getSoftwareType(mySerial).ToString = "" Then
+                            If myGozer.getSoftwareType(mySerial) = "" Then
                                 Call msgPanel(cUnableToConnect, msgTypes.failure)
                                 Exit Sub
                             End If
@@ -250,7 +250,7 @@ Public Class frmMain
         Dim mySysID As String = ""
         If My.Application.CommandLineArgs.Count > 0 Then
             If Not My.Application.CommandLineArgs.Item(0) = "" Then
-                mySysID = My.Application.CommandLineArgs.Item(0).ToString
+                mySysID = My.Application.CommandLineArgs.Item(0)
             Else
 
                 mySysID = "nopass"
@@ -273,7 +273,7 @@ Public Class frmMain
 
         If My.Application.CommandLineArgs.Count > 1 Then
             If Not My.Application.CommandLineArgs.Item(1) = "" Then
-                theDVRSerial = My.Application.CommandLineArgs.Item(1).ToString
+                theDVRSerial = My.Application.CommandLineArgs.Item(1)
             End If
         Else
             theDVRSerial = defaultSerial
@@ -429,7 +429,7 @@ Public Class frmMain
             'unable to connect - display error
             timerProg.Stop()
             pgGozer.Value = 0
-            MsgBox(ex.Message.ToString() + ex.StackTrace.ToString())
+            MsgBox(ex.Message + ex.StackTrace)
             msgPanel(cUnableToConnect, msgTypes.failure)
             Exit Sub
         End Try
@@ -629,7 +629,7 @@ Public Class frmMain
         Catch ex As Exception
             timerProg.Stop()
             pgGozer.Value = 0
-            MsgBox(ex.Message.ToString() + ex.StackTrace.ToString())
+            MsgBox(ex.Message + ex.StackTrace)
             msgPanel(cUnableToConnect, msgTypes.failure)
             Exit Sub
         End Try
@@ -1456,7 +1456,7 @@ Public Class frmMain
                 While counter <> numrows
                     mysysid = mydatatabley.Rows(counter)("SystemID").ToString
                     If mysysid <> Nothing Then
-                        allSysIDs(counter) = mysysid.ToString
+                        allSysIDs(counter) = mysysid
                     End If
                     counter = counter + 1
                 End While
@@ -1564,7 +1564,7 @@ Public Class frmMain
                     While counter <> numrows
                         mysysid = mydatatabley2.Rows(counter)("SystemID").ToString
                         If mysysid <> Nothing Then
-                            allSysIDs(counter) = mysysid.ToString
+                            allSysIDs(counter) = mysysid
                         End If
                         counter = counter + 1
                     End While
