@@ -187,7 +187,6 @@ Public Class frmMain
         txtSysID.Text = getMySysID()
 
         Dim myLCID As String = My.Computer.Info.InstalledUICulture.ThreeLetterISOLanguageName
-        Dim dutch As String = "nld"
 
         If myLCID = "eng" Then
             setUIToEnglish()
@@ -225,7 +224,7 @@ Public Class frmMain
             setUIToDutch()
         End If
 
-        If myLCID = dutch Then
+        If myLCID = "nld" Then
             setUIToDutch()
         End If
 
@@ -320,16 +319,11 @@ Public Class frmMain
     Private Sub writeSerialToRegistry(ByVal iSerial As String)
     End Sub
     Private Function IsSerialNumberAlreadyUsed(ByVal iSerial As String) As Boolean
-        Dim exists As Boolean = KeyTracker.IsExist(iSerial)
-        If exists = True Then
-            Return True
-        End If
-        Return False
+        Return KeyTracker.IsExist(iSerial)
     End Function
     Private Sub weHaveFailed(ByVal failureMessage As String)
         Me.Hide()
-        Dim myPoint As New Point(-500, -500)
-        Me.Location = myPoint
+        Me.Location = New Point(-500, -500)
         Me.FailureErrorMessage = failureMessage
         frmFailed.Show()
         frmFailed.Focus()
