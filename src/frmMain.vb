@@ -231,7 +231,7 @@ Public Class frmMain
     End Sub
     Private Sub timerProg_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerProg.Tick
 
-        If pgGozer.Value = 100 Then
+        If pgGozer.Value = pgGozer.Maximum Then
             timerProg.Stop()
 
             'Write the unlock code to registry.
