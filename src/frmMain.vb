@@ -1408,7 +1408,7 @@ Public Class frmMain
         'so len(numpassRegs) will equal number of previous registrations
 
         'holds counters, etc
-        Dim one As Integer = 1
+        Dim sysIndex As Integer = 1
         Dim f As Integer = 0
         Dim counter As Integer = 0
         Dim v As Integer = 0
@@ -1416,30 +1416,30 @@ Public Class frmMain
         Dim myS As String
         Dim myCheck As Boolean = True
 
-        Dim mydatatablex As New DataTable()
+        Dim myRegistrationTable As New DataTable()
         Dim connstring As String = "Data Source=sqlhost.example;Initial Catalog=""FENBEREX DATA"";Persist Security Info=True;User ID=FAQ;Password=YOUR_DB_PASSWORD"
-        Dim commandx As String = "SELECT * FROM tblSoftwareRegistration WHERE (SerialNumber = @serial)"
-        Dim dax As New SqlDataAdapter(commandx, connstring)
-        dax.SelectCommand.Parameters.AddWithValue("@serial", serial.ToString())
+        Dim RegistrationSelect As String = "SELECT * FROM tblSoftwareRegistration WHERE (SerialNumber = @serial)"
+        Dim daRegistration As New SqlDataAdapter(RegistrationSelect, connstring)
+        daRegistration.SelectCommand.Parameters.AddWithValue("@serial", serial.ToString())
 
         Try
-            dax.Fill(mydatatablex)
+            daRegistration.Fill(myRegistrationTable)
 
         Catch ex As Exception
 
         End Try
 
-        If mydatatablex.Rows.Count > 0 Then
-            Dim mydatatabley As New DataTable()
-            Dim commandy As String = "SELECT * FROM tblSoftwareRegistrationDetails WHERE (SerialNumber = @serial)"
-            Dim day As New SqlDataAdapter(commandy, connstring)
-            day.SelectCommand.Parameters.AddWithValue("@serial", serial.ToString())
+        If myRegistrationTable.Rows.Count > 0 Then
+            Dim myDetailsTable As New DataTable()
+            Dim DetailsSelect As String = "SELECT * FROM tblSoftwareRegistrationDetails WHERE (SerialNumber = @serial)"
+            Dim daDetails As New SqlDataAdapter(DetailsSelect, connstring)
+            daDetails.SelectCommand.Parameters.AddWithValue("@serial", serial.ToString())
             Try
-                day.Fill(mydatatabley)
+                daDetails.Fill(myDetailsTable)
             Catch ex As Exception
 
             End Try
-            Dim numrows = mydatatabley.Rows.Count()
+            Dim numrows = myDetailsTable.Rows.Count()
             Dim numpassregs(numrows) As String
             Dim allSysIDs(numrows) As String
 
@@ -1448,7 +1448,7 @@ Public Class frmMain
             Else
 
                 While counter <> numrows
-                    mysysid = mydatatabley.Rows(counter)("SystemID").ToString
+                    mysysid = myDetailsTable.Rows(counter)("SystemID").ToString
                     If mysysid <> Nothing Then
                         allSysIDs(counter) = mysysid
                     End If
@@ -1463,18 +1463,18 @@ Public Class frmMain
 
                 While v <> allSysIDs.Length - 1
                     Dim mynewSys As String = allSysIDs(0).Trim
-                    If allSysIDs(one) = Nothing Then
+                    If allSysIDs(sysIndex) = Nothing Then
                         Exit While
                     End If
 
-                    If mynewSys = allSysIDs(one).Trim Then
+                    If mynewSys = allSysIDs(sysIndex).Trim Then
                         'duplicate
                     Else
-                        numpassregs(f) = allSysIDs(one)
+                        numpassregs(f) = allSysIDs(sysIndex)
                         f = f + 1
                     End If
 
-                    one = one + 1
+                    sysIndex = sysIndex + 1
                     v = v + 1
                 End While
 
@@ -1509,7 +1509,7 @@ Public Class frmMain
                     'If myCheck is true then we know that the system id has not yet been registered
                     'so if the purchase record in question has been
                     'marked as Override then continue on or send failure message
-                    If mydatatablex.Rows(0)("Override") = True Then
+                    If myRegistrationTable.Rows(0)("Override") = True Then
                         Return 1
                     Else
                         Return 2
@@ -1526,28 +1526,28 @@ Public Class frmMain
             'If there is no record found with the serial number try checking
             'for serial number as a DVR serial number
 
-            Dim mydatatablex2 As New DataTable()
-            Dim commandy2 As String = "SELECT * FROM tblSoftwareRegistration WHERE (ProductSerialNumber = @serial)"
-            Dim day2 As New SqlDataAdapter(commandy2, connstring)
-            day2.SelectCommand.Parameters.AddWithValue("@serial", serial.ToString())
+            Dim myProductSerialTable As New DataTable()
+            Dim ProductSerialSelect As String = "SELECT * FROM tblSoftwareRegistration WHERE (ProductSerialNumber = @serial)"
+            Dim daProductSerial As New SqlDataAdapter(ProductSerialSelect, connstring)
+            daProductSerial.SelectCommand.Parameters.AddWithValue("@serial", serial.ToString())
             Try
-                day2.Fill(mydatatablex2)
+                daProductSerial.Fill(myProductSerialTable)
 
             Catch ex As Exception
 
             End Try
 
-            If mydatatablex2.Rows.Count > 0 Then
-                Dim mydatatabley2 As New DataTable()
-                Dim commandy3 As String = "SELECT * FROM tblSoftwareRegistrationDetails WHERE (SerialNumber = @serial)"
-                Dim day3 As New SqlDataAdapter(commandy3, connstring)
-                day3.SelectCommand.Parameters.AddWithValue("@serial", serial.ToString())
+            If myProductSerialTable.Rows.Count > 0 Then
+                Dim myProductDetailsTable As New DataTable()
+                Dim ProductDetailsSelect As String = "SELECT * FROM tblSoftwareRegistrationDetails WHERE (SerialNumber = @serial)"
+                Dim daProductDetails As New SqlDataAdapter(ProductDetailsSelect, connstring)
+                daProductDetails.SelectCommand.Parameters.AddWithValue("@serial", serial.ToString())
                 Try
-                    day3.Fill(mydatatabley2)
+                    daProductDetails.Fill(myProductDetailsTable)
                 Catch ex As Exception
 
                 End Try
-                Dim numrows = mydatatabley2.Rows.Count()
+                Dim numrows = myProductDetailsTable.Rows.Count()
                 Dim numpassregs(numrows) As String
                 Dim allSysIDs(numrows) As String
 
@@ -1556,7 +1556,7 @@ Public Class frmMain
                 Else
 
                     While counter <> numrows
-                        mysysid = mydatatabley2.Rows(counter)("SystemID").ToString
+                        mysysid = myProductDetailsTable.Rows(counter)("SystemID").ToString
                         If mysysid <> Nothing Then
                             allSysIDs(counter) = mysysid
                         End If
@@ -1570,18 +1570,18 @@ Public Class frmMain
 
                         While v <> allSysIDs.Length - 1
                             Dim mynewSys As String = allSysIDs(0).Trim
-                            If allSysIDs(one) = Nothing Then
+                            If allSysIDs(sysIndex) = Nothing Then
                                 Exit While
                             End If
 
-                            If mynewSys = allSysIDs(one).Trim Then
+                            If mynewSys = allSysIDs(sysIndex).Trim Then
                                 'duplicate
                             Else
-                                numpassregs(f) = allSysIDs(one)
+                                numpassregs(f) = allSysIDs(sysIndex)
                                 f = f + 1
                             End If
 
-                            one = one + 1
+                            sysIndex = sysIndex + 1
                             v = v + 1
                         End While
                     End If
@@ -1617,7 +1617,7 @@ Public Class frmMain
                         'If myCheck is true then we know that the system id has not yet been registered
                         'so if the purchase record in question has been
                         'marked as Override then continue on or send failure message
-                        If mydatatablex2.Rows(0)("Override") = True Then
+                        If myProductSerialTable.Rows(0)("Override") = True Then
                             Return 1
                         Else
                             Return 2
