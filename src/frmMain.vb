@@ -186,45 +186,45 @@ Public Class frmMain
         myGozer.Credentials = myWebCredentials
         txtSysID.Text = getMySysID()
 
-        Dim myLCID As String = My.Computer.Info.InstalledUICulture.ThreeLetterISOLanguageName
+        Dim myLanguage As String = My.Computer.Info.InstalledUICulture.ThreeLetterISOLanguageName
 
-        If myLCID = "eng" Then
+        If myLanguage = "eng" Then
             setUIToEnglish()
         End If
 
-        If myLCID = "fre" Then
+        If myLanguage = "fre" Then
             setUIToFrench()
         End If
 
-        If myLCID = "fra" Then
+        If myLanguage = "fra" Then
             setUIToFrench()
         End If
 
-        If myLCID = "spa" Then
+        If myLanguage = "spa" Then
             setUIToSpanish()
         End If
 
-        If myLCID = "ita" Then
+        If myLanguage = "ita" Then
             setUIToItalian()
         End If
 
-        If myLCID = "ger" Then
+        If myLanguage = "ger" Then
             setUIToGerman()
         End If
 
-        If myLCID = "deu" Then
+        If myLanguage = "deu" Then
             setUIToGerman()
         End If
 
-        If myLCID = "por" Then
+        If myLanguage = "por" Then
             setUIToPortugeuse()
         End If
 
-        If myLCID = "dut" Then
+        If myLanguage = "dut" Then
             setUIToDutch()
         End If
 
-        If myLCID = "nld" Then
+        If myLanguage = "nld" Then
             setUIToDutch()
         End If
 
