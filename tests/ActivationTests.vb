@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 4 to 7: Activate asks the activation service, here its stand-in, which always refuses.
+''' Activate asks the activation service, here its stand-in, which always refuses.
 ''' </summary>
 Public Class ActivationTests
     Implements IClassFixture(Of GozerStandIn)

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 1, 2, 3 and 8: the program starts, asks for a serial and closes.
+''' The program starts, asks for a serial and closes.
 ''' </summary>
 Public Class StartTests
 
