@@ -26,16 +26,16 @@ Module KeyTracker
                 key.SetValue(ValName, strtoadd)
             Else
                 Dim temp As String
-                temp = key.GetValue("SourceNum")
+                temp = key.GetValue(ValName)
                 ' A missing or empty value starts the list with this entry alone.
                 If temp = Nothing Then
                     key.SetValue(ValName, strtoadd)
                     Exit Sub
                 End If
-                Sources = key.GetValue("SourceNum")
+                Sources = key.GetValue(ValName)
                 ' Each new hash is appended after the existing entries.
                 ToAdd = Sources + strtoadd
-                key.DeleteValue("SourceNum")
+                key.DeleteValue(ValName)
                 key.SetValue(ValName, ToAdd)
             End If
 
